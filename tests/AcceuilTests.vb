@@ -54,7 +54,7 @@ Public Class AcceuilTests
     End Sub
 
     <Test>
-    Public Sub TestBeepsOnceThenGreysItself()
+    Public Sub TestGreysItselfAfterItsBeep()
         CType(Ctl("Tester"), Button).PerformClick()
         Assert.IsFalse(Ctl("Tester").Enabled)
         Assert.AreEqual(Color.Gray, Ctl("Tester").BackColor)
