@@ -15,7 +15,7 @@ Public Class Acceuil
         End While
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Acceuil_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         marche = False
 
         trd = New System.Threading.Thread(AddressOf ThreadTask)
