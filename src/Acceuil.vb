@@ -28,7 +28,7 @@ Public Class Acceuil
         btOn.Enabled = True
         btOff.Enabled = False
         btOff.BackColor = Color.Gray
-        Tester.Enabled = True
+        Tester.enabled = True
     End Sub
 
     Private Sub btOn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOn.Click
@@ -39,7 +39,7 @@ Public Class Acceuil
         btOff.Enabled = True
         btOff.BackColor = Color.Tomato
         Tester.Enabled = False
-        Tester.BackColor = Color.Gray
+        Tester.backColor = Color.Gray
     End Sub
 
     Private Sub btOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOff.Click
@@ -68,8 +68,8 @@ Public Class Acceuil
 
     Private Sub Tester_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tester.Click
         Console.Beep(200, 2000)
-        Tester.Enabled = False
-        Tester.BackColor = Color.Gray
+        Tester.enabled = false
+        Tester.backColor = color.gray
     End Sub
 
 End Class
